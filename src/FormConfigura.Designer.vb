@@ -54,7 +54,7 @@ Partial Class FormConfigura
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Public WithEvents CheckSuoni As System.Windows.Forms.CheckBox
-    Friend WithEvents WinFormResizer1 As NorronorSystem.Windows.Forms.WinFormResizer
+    Friend WithEvents WinFormResizer1 As FengariSystem.Windows.Forms.WinFormResizer
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
     Public WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
@@ -112,7 +112,7 @@ Partial Class FormConfigura
         Me.Button1 = New System.Windows.Forms.Button()
         Me.ListBox1 = New System.Windows.Forms.ListBox()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
-        Me.WinFormResizer1 = New NorronorSystem.Windows.Forms.WinFormResizer(Me.components)
+        Me.WinFormResizer1 = New FengariSystem.Windows.Forms.WinFormResizer(Me.components)
         Me.Label4 = New System.Windows.Forms.Label()
         Me.CheckDisabilitaMousePersonalizzato = New System.Windows.Forms.CheckBox()
         Me.MainMenu1.SuspendLayout()

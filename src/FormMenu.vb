@@ -38,6 +38,12 @@ Friend Class FormMenu
 
   Private Sub mnuDocum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDocum.Click
     ' The manual must sit beside the executable; Windows opens it with the associated viewer.
-    System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\letturarapida.pdf")
+    ' Mono hands no document to a viewer, so there xdg-open is asked for it.
+    Dim Manuale As String = IO.Path.Combine(My.Application.Info.DirectoryPath, "letturarapida.pdf")
+    If Environment.OSVersion.Platform = PlatformID.Unix Then
+      System.Diagnostics.Process.Start("xdg-open", """" & Manuale & """")
+    Else
+      System.Diagnostics.Process.Start(Manuale)
+    End If
   End Sub
 End Class

@@ -92,6 +92,11 @@ Public Module Interfaccia
         Filo.IsBackground = True
         Filo.Start()
         Pronto.WaitOne()
+        ' The UI thread ends before the tests' domain is unloaded.
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub()
+                                                             Ponte.Invoke(Sub() Application.ExitThread())
+                                                             Filo.Join()
+                                                         End Sub
     End Sub
 
     Private Sub Rispondi(ByVal sender As Object, ByVal e As EventArgs)

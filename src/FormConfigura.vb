@@ -252,6 +252,7 @@ Partial Friend Class FormConfigura
 
   '***modifica l'aumento/diminuzione del livello
   Private Sub OptionCambiaLivello_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OptionCambiaLivello.CheckedChanged
+    My.Settings.CambioLivello = OptionCambiaLivello.Checked
     If OptionCambiaLivello.Checked Then
       ' The saved thresholds are restored before the bars become visible again.
       HScrollAumentaOgniQuanteLivello.Value = My.Settings.AumentaOgniQuanteLivello

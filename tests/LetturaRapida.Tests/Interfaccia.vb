@@ -10,6 +10,7 @@ Imports Impostazioni = LetturaRapida.My.MySettings
 ''' </summary>
 Public Module Interfaccia
     Private Ponte As Control
+    Private Fine As Boolean
     ''' <summary>What the next dialog answers: a file name, a Color or a Font; Nothing cancels.</summary>
     Public Risposta As Object
     ''' <summary>The text of each message box and the name of each modal form answered.</summary>
@@ -86,7 +87,10 @@ Public Module Interfaccia
                                    AddHandler Orologio.Tick, AddressOf Rispondi
                                    Orologio.Start()
                                    Pronto.Set()
-                                   Application.Run()
+                                   ' "Esci" ends the message loop, as it ends the program; the tests go on.
+                                   Do
+                                       Application.Run()
+                                   Loop Until Fine
                                End Sub)
         Filo.SetApartmentState(ApartmentState.STA)
         Filo.IsBackground = True
@@ -94,6 +98,7 @@ Public Module Interfaccia
         Pronto.WaitOne()
         ' The UI thread ends before the tests' domain is unloaded.
         AddHandler AppDomain.CurrentDomain.DomainUnload, Sub()
+                                                             Fine = True
                                                              Ponte.Invoke(Sub() Application.ExitThread())
                                                              Filo.Join()
                                                          End Sub
@@ -108,9 +113,14 @@ Public Module Interfaccia
                     Finestra.Close()
                 Case "DialogForm"
                     Dim Dialogo As Object = Campo(Finestra, "owner")
-                    Dim Proprieta As String = If(TypeOf Dialogo Is FileDialog, "FileName", If(TypeOf Dialogo Is ColorDialog, "Color", "Font"))
-                    If Risposta IsNot Nothing Then CallByName(Dialogo, Proprieta, CallType.Set, Risposta)
-                    Finestra.DialogResult = If(Risposta Is Nothing, DialogResult.Cancel, DialogResult.OK)
+                    If TypeOf Dialogo Is FileDialog Then
+                        ' Mono's file dialog takes a name only from its own box and button.
+                        Campo(Dialogo, "fileNameComboBox").Text = Risposta
+                        Campo(Dialogo, If(Risposta Is Nothing, "cancelButton", "openSaveButton")).PerformClick()
+                    Else
+                        If Risposta IsNot Nothing Then CallByName(Dialogo, If(TypeOf Dialogo Is ColorDialog, "Color", "Font"), CallType.Set, Risposta)
+                        Finestra.DialogResult = If(Risposta Is Nothing, DialogResult.Cancel, DialogResult.OK)
+                    End If
                 Case Else
                     Risposte.Add(Finestra.Name)
                     Finestra.Close()
@@ -119,6 +129,10 @@ Public Module Interfaccia
     End Sub
 
     Private Function Campo(ByVal Oggetto As Object, ByVal Nome As String) As Object
-        Return Oggetto.GetType().GetField(Nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Oggetto)
+        Dim Tipo As Type = Oggetto.GetType()
+        Do While Tipo.GetField(Nome, BindingFlags.NonPublic Or BindingFlags.Instance) Is Nothing
+            Tipo = Tipo.BaseType
+        Loop
+        Return Tipo.GetField(Nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Oggetto)
     End Function
 End Module

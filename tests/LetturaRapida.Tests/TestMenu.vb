@@ -17,7 +17,7 @@ Public Class TestMenu
                    Programma.Forms.FormMenu.mnuDocum.PerformClick()
                End Sub)
         For i As Integer = 1 To 50
-            If File.Exists(Aperto) Then Exit For
+            If File.Exists(Aperto) AndAlso New FileInfo(Aperto).Length > 0 Then Exit For
             Attendi(100)
         Next
         Assert.Equal(Path.Combine(Programma.Application.Info.DirectoryPath, "letturarapida.pdf"), File.ReadAllText(Aperto).Trim())

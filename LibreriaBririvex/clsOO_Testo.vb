@@ -128,6 +128,10 @@ Public Class clsOO_Testo
     Private Shared Sub NuovoDocumento()
         Documento = New XmlDocument
         Dim Radice As XmlElement = Nodo("office:document", "office:version", "1.2", "office:mimetype", "application/vnd.oasis.opendocument.text")
+        For Each Spazio As KeyValuePair(Of String, String) In Spazi
+            Radice.SetAttribute("xmlns:" & Spazio.Key, Spazio.Value)
+        Next
+        Documento.AppendChild(Documento.CreateXmlDeclaration("1.0", "UTF-8", Nothing))
         Documento.AppendChild(Radice)
         Stili = Nodo("office:automatic-styles")
         Dim Bordo As XmlElement = Nodo("style:style", "style:name", "Bordo", "style:family", "table-cell")

@@ -65,11 +65,7 @@ Public Module Interfaccia
 
     ''' <summary>Raises a protected event method, such as OnKeyUp, as the user's action would.</summary>
     Public Sub Solleva(ByVal Controllo As Control, ByVal Metodo As String, ByVal Argomenti As EventArgs)
-        Dim Tipo As Type = Controllo.GetType()
-        Do While Tipo.GetMethod(Metodo, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.DeclaredOnly) Is Nothing
-            Tipo = Tipo.BaseType
-        Loop
-        Tipo.GetMethod(Metodo, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.DeclaredOnly).Invoke(Controllo, {Argomenti})
+        Controllo.GetType().GetMethod(Metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Controllo, {Argomenti})
     End Sub
 
     Public Sub Scrivi(ByVal Casella As TextBox, ByVal Testo As String)

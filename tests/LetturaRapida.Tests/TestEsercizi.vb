@@ -8,6 +8,19 @@ Public Class TestEsercizi
         Return String.Join(" ", Contatore.Controls.Cast(Of Control).Reverse().Select(Function(c) c.Text.Replace(vbNewLine, " ")))
     End Function
 
+    ''' <summary>
+    ''' After one right answer, one repeat and one wrong answer, the status bar and the counters
+    ''' say so, and "Azzera conteggio" clears the counters.
+    ''' </summary>
+    Private Shared Sub UnaPerTipoPoiAzzera(ByVal Barra As StatusStrip, ByVal Contatore As Control, ByVal Azzera As ToolStripItem)
+        Assert.StartsWith("Corretti: 1 ", Barra.Items("LblCorretti").Text)
+        Assert.StartsWith("Ripetizioni: 1 ", Barra.Items("LblRipetizioni").Text)
+        Assert.StartsWith("Non corretti: 1 ", Barra.Items("lblErrati").Text)
+        Assert.Equal("Esatti 1 Errati 1", Conteggi(Contatore))
+        Azzera.PerformClick()
+        Assert.Equal("Esatti 0 Errati 0", Conteggi(Contatore))
+    End Sub
+
     <Fact>
     Public Sub CopiaDelTestoContaGiusteSbagliateERipetizioni()
         Ricomincia()
@@ -28,12 +41,7 @@ Public Class TestEsercizi
                    Assert.True(Esercizio.LabelParolaDaLeggere.Visible)
                    Scrivi(Esercizio.TextParolaDaScrivere, "sbagliata")
                    Scrivi(Esercizio.TextParolaDaScrivere, Parola)
-                   Assert.StartsWith("Corretti: 1 ", Esercizio.LblCorretti.Text)
-                   Assert.StartsWith("Ripetizioni: 1 ", Esercizio.LblRipetizioni.Text)
-                   Assert.StartsWith("Non corretti: 1 ", Esercizio.lblErrati.Text)
-                   Assert.Equal("Esatti 1 Errati 1", Conteggi(Esercizio.CtrlEsattiErratiOrizzontale1))
-                   Esercizio.mnuAzzera.PerformClick()
-                   Assert.Equal("Esatti 0 Errati 0", Conteggi(Esercizio.CtrlEsattiErratiOrizzontale1))
+                   UnaPerTipoPoiAzzera(Esercizio.StatusStrip1, Esercizio.CtrlEsattiErratiOrizzontale1, Esercizio.mnuAzzera)
                    Esercizio.ButtonCancella.PerformClick()
                    Assert.Equal("", Esercizio.TextParolaDaScrivere.Text)
                    Dim Dimensione As Single = Esercizio.LabelParolaDaLeggere.Font.Size
@@ -58,12 +66,7 @@ Public Class TestEsercizi
                    Esercizio.CommandMostraParola.PerformClick()
                    Esercizio.ButtonCancella.PerformClick()
                    Esercizio.CommandRipetiParola.PerformClick()
-                   Assert.StartsWith("Corretti: 1 ", Esercizio.LblCorretti.Text)
-                   Assert.StartsWith("Ripetizioni: 1 ", Esercizio.LblRipetizioni.Text)
-                   Assert.StartsWith("Non corretti: 1 ", Esercizio.lblErrati.Text)
-                   Assert.Equal("Esatti 1 Errati 1", Conteggi(Esercizio.CtrlEsattiErratiOrizzontale1))
-                   Esercizio.mnuAzzera.PerformClick()
-                   Assert.Equal("Esatti 0 Errati 0", Conteggi(Esercizio.CtrlEsattiErratiOrizzontale1))
+                   UnaPerTipoPoiAzzera(Esercizio.StatusStrip1, Esercizio.CtrlEsattiErratiOrizzontale1, Esercizio.mnuAzzera)
                End Sub)
     End Sub
 End Class

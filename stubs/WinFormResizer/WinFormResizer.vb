@@ -70,8 +70,9 @@ Public Class WinFormResizer
             rx = Math.Min(rx, ry)
             ry = rx
         End If
-        Dim fattore As Single = Math.Min(rx, ry) / RapportoCaratteri
-        RapportoCaratteri = Math.Min(rx, ry)
+        Dim rapporto As Single = Math.Min(rx, ry)
+        Dim fattore As Single = rapporto / RapportoCaratteri
+        RapportoCaratteri = rapporto
         ' Only controls with a font of their own are scaled: the others take the one of their parent.
         Dim conCarattere As New List(Of Control)
         For Each controllo As Control In LimitiOriginali.Keys

@@ -248,10 +248,10 @@ Friend Class FormConScrittura
 
         Dim ParolaCorretta As Boolean = False
 
-        ' CorrispondenzaMM makes the match case-sensitive. Otherwise both sides are uppercased.
-        ' Surrounding spaces never count.
+        ' CorrispondenzaMM makes the match case-sensitive, against the word as shown (in capitals
+        ' with UsaMaiuscolo). Otherwise both sides are uppercased. Surrounding spaces never count.
         If My.Settings.CorrispondenzaMM = True Then
-            If Me.TextParolaDaScrivere.Text.Trim = ElencoParole(Caso).Trim Then
+            If Me.TextParolaDaScrivere.Text.Trim = LabelParolaDaLeggere.Text.Trim Then
                 ParolaCorretta = True
             Else
                 ParolaCorretta = False

@@ -40,6 +40,10 @@ Public Class TestRegole
                    Assert.StartsWith("Non corretti: 1 ", Esercizio.lblErrati.Text)
                    Scrivi(Esercizio.TextParolaDaScrivere, "  giardino ")
                    Assert.StartsWith("Corretti: 2 ", Esercizio.LblCorretti.Text)
+                   Impostazioni.Default.UsaMaiuscolo = True
+                   Esercizio.CommandMostraParola.PerformClick()
+                   Scrivi(Esercizio.TextParolaDaScrivere, "BAMBINO")
+                   Assert.StartsWith("Corretti: 3 ", Esercizio.LblCorretti.Text)
                End Sub)
     End Sub
 

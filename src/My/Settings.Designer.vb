@@ -21,6 +21,10 @@ Namespace My
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
     Private Shared Sub AutoSaveSettings(ByVal sender As Global.System.Object, ByVal e As Global.System.EventArgs)
         If My.Application.SaveMySettingsOnExit Then
+            ' Mono writes a setting never assigned as an empty value (a Color then reads back Empty): assign each first.
+            For Each Valore As Global.System.Configuration.SettingsPropertyValue In My.Settings.PropertyValues
+                Valore.PropertyValue = Valore.PropertyValue
+            Next
             My.Settings.Save()
         End If
     End Sub

@@ -121,6 +121,11 @@ Public Class TestConfigura
     <Fact>
     Public Sub UnaImpostazioneCambiataRestaDopoLUscita()
         Ricomincia()
+        ' As at a new user's first start: nothing saved yet, every setting at its default.
+        For Each Salvate As String In Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", SearchOption.AllDirectories)
+            If Salvate.Contains("LetturaRapida.Tests") Then File.Delete(Salvate)
+        Next
+        Impostazioni.Default.Reload()
         Dim Configura As FormConfigura = ApriConfigurazione()
         Esegui(Sub()
                    Scorri(Configura.HScrollVelocita, 23)
@@ -131,5 +136,7 @@ Public Class TestConfigura
         Esegui(Sub() GetType(WindowsFormsApplicationBase).GetMethod("OnShutdown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Programma.Application, Nothing))
         Impostazioni.Default.Reload()
         Assert.Equal(23, Impostazioni.Default.VelocitaPresentazioneParola)
+        ' A setting left at its default comes back too.
+        Assert.Equal(Color.LightSteelBlue, Impostazioni.Default.QualeColoreSfondo)
     End Sub
 End Class

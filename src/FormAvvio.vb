@@ -35,7 +35,7 @@ Friend Class FormAvvio
             ElencoListe(QuantiLivelli) = Mid(Fi.Name, 1, Fi.Name.Length - 4)
         Next
         ReDim Preserve ElencoListe(QuantiLivelli) ' elimina eventuali elementi extra
-        ' Sorts as text, so "lista10" comes before "lista2".
-        Array.Sort(ElencoListe)
+        ' Shorter names come first, then text order, so "lista2" comes before "lista10".
+        Array.Sort(ElencoListe, Function(a As String, b As String) If(Len(a) = Len(b), String.Compare(a, b), Len(a) - Len(b)))
     End Sub
 End Class

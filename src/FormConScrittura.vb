@@ -75,6 +75,11 @@ Friend Class FormConScrittura
         Dim LettoreNelFile As IO.StreamReader
         Dim FlussoNelFile As IO.FileStream
 
+        ' A saved level beyond the lists found (e.g. after list files were removed) has no name.
+        If My.Settings.LivelloScelto > QuantiLivelli Then
+            MsgBox("Ci sono problemi nella lettura delle liste: configurare nuovamente il livello")
+            Exit Sub
+        End If
         Dim NomeFile As String = CartellaListe & ElencoListe(My.Settings.LivelloScelto) & ".txt"
 
         ' On a missing file, ElencoParole and QuanteParole keep their previous content, even if
@@ -172,6 +177,11 @@ Friend Class FormConScrittura
     End Sub
 
     Private Sub CommandMostraParola_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CommandMostraParola.Click
+        ' No word to show: the list holds only blank lines, or none could be read.
+        If QuanteParole = 0 Then
+            MsgBox("Ci sono problemi nella lettura delle liste: configurare nuovamente il livello")
+            Exit Sub
+        End If
         GeneraEsercizio()
 
         Me.Timer1.Enabled = True
@@ -192,8 +202,9 @@ Friend Class FormConScrittura
             Caso = MioRandom.Next(QuanteParole)
         Else
             Caso = Caso + 1
-            ' Sequential order wraps, e.g. with 5 words index 4 is followed by 0.
-            If Caso = QuanteParole Then Caso = 0
+            ' Sequential order wraps, e.g. with 5 words index 4 is followed by 0. After a level change
+            ' to a shorter list the index can already be past its end, and it wraps too.
+            If Caso >= QuanteParole Then Caso = 0
         End If
 
         If My.Settings.UsaMaiuscolo = True Then
@@ -203,6 +214,12 @@ Friend Class FormConScrittura
         End If
 
         QuantiEserciziEseguiti += 1
+        ' A full table is copied into one twice as long: ReDim Preserve keeps only the last dimension.
+        If QuantiEserciziEseguiti > ElencoEserciziEseguiti.GetUpperBound(0) Then
+            Dim PiuRighe(QuantiEserciziEseguiti * 2, 3) As String
+            Array.Copy(ElencoEserciziEseguiti, PiuRighe, ElencoEserciziEseguiti.Length)
+            ElencoEserciziEseguiti = PiuRighe
+        End If
         ElencoEserciziEseguiti(QuantiEserciziEseguiti, 0) = "Liv. " & My.Settings.LivelloScelto.ToString
         ElencoEserciziEseguiti(QuantiEserciziEseguiti, 1) = LabelParolaDaLeggere.Text
         ElencoEserciziEseguiti(QuantiEserciziEseguiti, 2) = ""
@@ -422,7 +439,7 @@ Friend Class FormConScrittura
                 clsOO_Testo.SalvaPDF()
             End If
         Catch ex As Exception
-
+            MsgBox("Non riesco a creare il documento: " & ex.Message, vbCritical, "Azione annullata")
         End Try
     End Sub
 

@@ -30,10 +30,11 @@ Partial Friend Class FormConfigura
     HScrollLivello.Maximum = QuantiLivelli
     Try
       ' A value outside Minimum..Maximum throws ArgumentOutOfRangeException. Maximum is set to
-      ' QuantiLivelli first, and the catch leaves the bar at its previous position.
+      ' QuantiLivelli first, and the catch leaves the bar at its previous position, which then
+      ' becomes the saved level, e.g. after list files were removed.
       HScrollLivello.Value = My.Settings.LivelloScelto
     Catch ex As Exception
-
+      My.Settings.LivelloScelto = HScrollLivello.Value
     End Try
     ' The list name is taken from the saved LivelloScelto, not from the bar's value.
     LabelLivello.Text = "Livello " & HScrollLivello.Value.ToString & " - " & ElencoListe(My.Settings.LivelloScelto)
@@ -388,9 +389,10 @@ Partial Friend Class FormConfigura
       ElencoListe(QuantiLivelli) = Mid(File.Name, 1, File.Name.Length - 4) ' tolto .txt
     Next
     ReDim Preserve ElencoListe(QuantiLivelli)
-    ' The whole array is sorted, including the empty slot 0. Nothing sorts before any string, so
-    ' names stay at indices 1..QuantiLivelli.
-    System.Array.Sort(Of String)(ElencoListe)
+    ' The whole array is sorted as at the start, including the empty slot 0. Nothing sorts before
+    ' any string, so names stay at indices 1..QuantiLivelli.
+    System.Array.Sort(Of String)(ElencoListe, Function(a As String, b As String) If(Len(a) = Len(b), String.Compare(a, b), Len(a) - Len(b)))
+    HScrollLivello.Maximum = QuantiLivelli
 
     ListBox1.Items.Clear()
     For i As Integer = 1 To ElencoListe.Length - 1

@@ -40,10 +40,15 @@ Friend Class FormMenu
     ' The manual must sit beside the executable; Windows opens it with the associated viewer.
     ' Mono hands no document to a viewer, so there xdg-open is asked for it.
     Dim Manuale As String = IO.Path.Combine(My.Application.Info.DirectoryPath, "letturarapida.pdf")
-    If Environment.OSVersion.Platform = PlatformID.Unix Then
-      System.Diagnostics.Process.Start("xdg-open", """" & Manuale & """")
-    Else
-      System.Diagnostics.Process.Start(Manuale)
-    End If
+    Try
+      If Environment.OSVersion.Platform = PlatformID.Unix Then
+        System.Diagnostics.Process.Start("xdg-open", """" & Manuale & """")
+      Else
+        System.Diagnostics.Process.Start(Manuale)
+      End If
+    Catch ex As Exception
+      ' A missing manual or viewer is reported instead of ending the program.
+      MsgBox("Non riesco ad aprire la documentazione: " & ex.Message, vbCritical, "Azione annullata")
+    End Try
   End Sub
 End Class

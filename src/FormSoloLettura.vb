@@ -17,8 +17,8 @@ Friend Class FormSoloLettura
     Private RipetizioniNellaParola As Integer = 0 ' servira` in caso di lettura rapida
     Private ErroriNellaParola As Integer = 0 ' servira` in caso di duplice tentativo
     ''' <summary>
-    ''' Rows 1 to 1000 hold the session; row 0 stays empty because the counter is raised before each
-    ''' write. Columns: level, word, repetitions, errors.
+    ''' Rows from 1 hold the session, 1000 at first; row 0 stays empty because the counter is raised
+    ''' before each write. Columns: level, word, repetitions, errors.
     ''' </summary>
     Private ElencoEserciziEseguiti(1000, 3) As String
     Private QuantiEserciziEseguiti As Integer = 0
@@ -52,6 +52,11 @@ Friend Class FormSoloLettura
 
     Private Sub LeggiLista()
         'lettura della lista
+        ' A saved level beyond the lists found (e.g. after list files were removed) has no name.
+        If My.Settings.LivelloScelto > QuantiLivelli Then
+            MsgBox("Ci sono problemi nella lettura delle liste: configurare nuovamente il livello")
+            Exit Sub
+        End If
         Dim NomeFileDaLeggere As String = CartellaListe & ElencoListe(My.Settings.LivelloScelto) & ".txt"
         ' When the file is missing, the previous word list and count stay in use.
         If Not File.Exists(NomeFileDaLeggere) Then 'controllo se esiste il file
@@ -140,6 +145,11 @@ Friend Class FormSoloLettura
 
     Private Sub CommandMostraParola_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) _
     Handles CommandMostraParola.Click
+        ' No word to show: the list holds only blank lines, or none could be read.
+        If QuanteParole = 0 Then
+            MsgBox("Ci sono problemi nella lettura delle liste: configurare nuovamente il livello")
+            Exit Sub
+        End If
         GeneraEsercizio()
         Timer1.Enabled = True
         ' Both buttons sit at the same position, so only one of them is ever visible.
@@ -155,9 +165,9 @@ Friend Class FormSoloLettura
             Caso = MioRandom.Next(QuanteParole)
         Else
             ' Caso starts at -1, so sequential order begins with the first word and wraps to 0
-            ' after the last.
+            ' after the last, or when a level change has left it past the end of a shorter list.
             Caso += 1
-            If Caso = QuanteParole Then
+            If Caso >= QuanteParole Then
                 Caso = 0
             End If
         End If
@@ -170,6 +180,12 @@ Friend Class FormSoloLettura
 
         ' Each shown word gets a new row, even when it is never marked right or wrong.
         QuantiEserciziEseguiti += 1
+        ' A full table is copied into one twice as long: ReDim Preserve keeps only the last dimension.
+        If QuantiEserciziEseguiti > ElencoEserciziEseguiti.GetUpperBound(0) Then
+            Dim PiuRighe(QuantiEserciziEseguiti * 2, 3) As String
+            Array.Copy(ElencoEserciziEseguiti, PiuRighe, ElencoEserciziEseguiti.Length)
+            ElencoEserciziEseguiti = PiuRighe
+        End If
         ElencoEserciziEseguiti(QuantiEserciziEseguiti, 0) = "Liv. " & (My.Settings.LivelloScelto).ToString
         ElencoEserciziEseguiti(QuantiEserciziEseguiti, 1) = LabelParolaDaLeggere.Text
         ElencoEserciziEseguiti(QuantiEserciziEseguiti, 2) = ""
@@ -310,7 +326,7 @@ Friend Class FormSoloLettura
                 SalvaPDF()
             End If
         Catch ex As Exception
-
+            MsgBox("Non riesco a creare il documento: " & ex.Message, vbCritical, "Azione annullata")
         End Try
 
     End Sub

@@ -20,7 +20,20 @@ Public Class TestConfigura
     <Fact>
     Public Sub LeScelteDidatticheArrivanoAlleImpostazioniEAllEsercizio()
         Ricomincia()
+        ' A saved level beyond the lists found: the exercises say so, the configuration takes the bar's level.
+        Impostazioni.Default.LivelloScelto = QuantiLivelli + 1
+        Esegui(Sub()
+                   Programma.Forms.FormMenu._Command1_0.PerformClick()
+                   Programma.Forms.FormConScrittura.CommandMostraParola.PerformClick()
+                   Programma.Forms.FormConScrittura.mnuEsci.PerformClick()
+                   Programma.Forms.FormMenu.Button1.PerformClick()
+                   Programma.Forms.FormSoloLettura.CommandMostraParola.PerformClick()
+                   Programma.Forms.FormSoloLettura.mnuEsci.PerformClick()
+               End Sub)
+        Assert.Equal(Enumerable.Repeat("Ci sono problemi nella lettura delle liste: configurare nuovamente il livello", 4), Risposte)
         Dim Configura As FormConfigura = ApriConfigurazione()
+        Assert.Equal("Livello 1 - lista1", Leggi(Function() Configura.LabelLivello.Text))
+        Assert.Equal(1, Impostazioni.Default.LivelloScelto)
         Esegui(Sub()
                    Configura.OptionOrdineSequenziale.Checked = True
                    Configura.maiuscolo.Checked = True

@@ -100,19 +100,37 @@ Public Class TestRegole
     Public Sub LeListeSaltanoLeRigheVuoteEInOrdineSequenzialeRicominciano()
         Ricomincia()
         File.WriteAllText(CartellaListe & "lista1.txt", String.Join(vbCrLf, {"uno", "", "   ", "due", "tre", "quattro", "cinque"}))
-        Impostazioni.Default.LivelloScelto = 1
+        Impostazioni.Default.LivelloScelto = 2
         Impostazioni.Default.OrdineCasuale = False
+        Impostazioni.Default.DiminuisciOgniQuanteLivello = 3
         Dim Esercizio As FormConScrittura = ApriCopia()
         Dim Parole As New List(Of String)
         Esegui(Sub()
+                   ' Past the fifth word of lista2, three errors go down to the five words of lista1.
+                   For i As Integer = 1 To 6
+                       Esercizio.GeneraEsercizio()
+                   Next
+                   Sbagliate(Esercizio, 3)
                    For i As Integer = 1 To 6
                        Esercizio.GeneraEsercizio()
                        Parole.Add(Esercizio.LabelParolaDaLeggere.Text)
                    Next
                    Esercizio.mnuEsci.PerformClick()
+                   Impostazioni.Default.LivelloScelto = 2
+                   Programma.Forms.FormMenu.Button1.PerformClick()
+                   Dim Lettura As FormSoloLettura = Programma.Forms.FormSoloLettura
+                   For i As Integer = 1 To 6
+                       Lettura.GeneraEsercizio()
+                   Next
+                   For i As Integer = 1 To 3
+                       Lettura.ButtonCancella.PerformClick()
+                   Next
+                   Lettura.CommandMostraParola.PerformClick()
+                   Parole.Add(Lettura.LabelParolaDaLeggere.Text)
+                   Lettura.mnuEsci.PerformClick()
                    Programma.Forms.FormMenu.mnuConfig.PerformClick()
                End Sub)
-        Assert.Equal({"uno", "due", "tre", "quattro", "cinque", "uno"}, Parole)
+        Assert.Equal({"uno", "due", "tre", "quattro", "cinque", "uno", "uno"}, Parole)
         Attendi(200)
         Assert.Equal("uno" & vbNewLine & "due" & vbNewLine & "tre" & vbNewLine, Leggi(Function() Programma.Forms.FormConfigura.Label2.Text))
     End Sub

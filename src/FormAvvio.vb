@@ -36,6 +36,6 @@ Friend Class FormAvvio
         Next
         ReDim Preserve ElencoListe(QuantiLivelli) ' elimina eventuali elementi extra
         ' Shorter names come first, then text order, so "lista2" comes before "lista10".
-        Array.Sort(ElencoListe, Function(a As String, b As String) If(Len(a) = Len(b), String.Compare(a, b), Len(a) - Len(b)))
+        Array.Sort(ElencoListe, AddressOf ConfrontaNomiListe)
     End Sub
 End Class

@@ -180,12 +180,7 @@ Friend Class FormSoloLettura
 
         ' Each shown word gets a new row, even when it is never marked right or wrong.
         QuantiEserciziEseguiti += 1
-        ' A full table is copied into one twice as long: ReDim Preserve keeps only the last dimension.
-        If QuantiEserciziEseguiti > ElencoEserciziEseguiti.GetUpperBound(0) Then
-            Dim PiuRighe(QuantiEserciziEseguiti * 2, 3) As String
-            Array.Copy(ElencoEserciziEseguiti, PiuRighe, ElencoEserciziEseguiti.Length)
-            ElencoEserciziEseguiti = PiuRighe
-        End If
+        AllargaSePiena(ElencoEserciziEseguiti, QuantiEserciziEseguiti)
         ElencoEserciziEseguiti(QuantiEserciziEseguiti, 0) = "Liv. " & (My.Settings.LivelloScelto).ToString
         ElencoEserciziEseguiti(QuantiEserciziEseguiti, 1) = LabelParolaDaLeggere.Text
         ElencoEserciziEseguiti(QuantiEserciziEseguiti, 2) = ""

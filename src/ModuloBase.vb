@@ -79,4 +79,24 @@ Module ModuloBase
         Next
     End Sub
 
+    ''' <summary>
+    ''' The order of the levels: shorter names come first, then text order, so "lista2" comes before
+    ''' "lista10". Nothing (the empty slot 0) has length 0 and sorts first.
+    ''' </summary>
+    Public Function ConfrontaNomiListe(ByVal a As String, ByVal b As String) As Integer
+        If Len(a) = Len(b) Then Return String.Compare(a, b)
+        Return Len(a) - Len(b)
+    End Function
+
+    ''' <summary>
+    ''' Copies a full table of exercises into one twice as long before row Riga is written:
+    ''' ReDim Preserve keeps only the last dimension.
+    ''' </summary>
+    Public Sub AllargaSePiena(ByRef Tabella(,) As String, ByVal Riga As Integer)
+        If Riga <= Tabella.GetUpperBound(0) Then Exit Sub
+        Dim PiuRighe(Riga * 2, Tabella.GetUpperBound(1)) As String
+        Array.Copy(Tabella, PiuRighe, Tabella.Length)
+        Tabella = PiuRighe
+    End Sub
+
 End Module

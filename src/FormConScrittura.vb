@@ -389,7 +389,6 @@ Friend Class FormConScrittura
 
     Private Sub StampaScheda(ByVal SePdf As Boolean)
         Try
-            clsOO_Testo.ControllaPresenzaOpenOffice()
             If clsOO_Testo.ControllaPresenzaOpenOffice() = False Then
                 MsgBox("Non trovo OpenOffice installato su questo computer", vbCritical, "Azione annullata")
                 Exit Sub

@@ -13,8 +13,8 @@ Friend Class FormMenu
   End Sub
 
   Private Sub _Command1_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Command1_1.Click
-    Application.[Exit]()
     Try
+      Application.[Exit]()
     Catch ex As Exception
       Me.Close()
     End Try

@@ -274,7 +274,6 @@ Friend Class FormSoloLettura
     End Sub
     Private Sub StampaScheda(ByVal SePdf As Boolean)
         Try
-            ControllaPresenzaOpenOffice()
             If ControllaPresenzaOpenOffice() = False Then
                 MsgBox("Non trovo OpenOffice installato su questo computer", vbCritical, "Azione annullata")
                 Exit Sub

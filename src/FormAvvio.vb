@@ -19,7 +19,7 @@ Friend Class FormAvvio
         ' Copies only when the folder is missing, so lists changed later are kept.
         If Not Directory.Exists(CartellaListe) Then
             Try
-                CopiaCartellaEContenuto((My.Application.Info.DirectoryPath & "\TestiLetturaRapida\"), CartellaListe)
+                CopiaCartellaEContenuto(My.Application.Info.DirectoryPath & "\TestiLetturaRapida\", CartellaListe)
             Catch ex As Exception
 
             End Try

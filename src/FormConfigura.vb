@@ -391,7 +391,7 @@ Partial Friend Class FormConfigura
     ReDim Preserve ElencoListe(QuantiLivelli)
     ' The whole array is sorted as at the start, including the empty slot 0. Nothing sorts before
     ' any string, so names stay at indices 1..QuantiLivelli.
-    System.Array.Sort(Of String)(ElencoListe, AddressOf ConfrontaNomiListe)
+    Array.Sort(ElencoListe, AddressOf ConfrontaNomiListe)
     HScrollLivello.Maximum = QuantiLivelli
 
     ListBox1.Items.Clear()

@@ -47,7 +47,7 @@ Friend Class FormSoloLettura
         LeggiLista()
         ' Same setting turned into milliseconds: 15 tenths times 100 gives 1500 ms before the word
         ' is hidden.
-        Me.Timer1.Interval = (My.Settings.VelocitaPresentazioneParola * 100)
+        Me.Timer1.Interval = My.Settings.VelocitaPresentazioneParola * 100
     End Sub
 
     Private Sub LeggiLista()
@@ -181,7 +181,7 @@ Friend Class FormSoloLettura
         ' Each shown word gets a new row, even when it is never marked right or wrong.
         QuantiEserciziEseguiti += 1
         AllargaSePiena(ElencoEserciziEseguiti, QuantiEserciziEseguiti)
-        ElencoEserciziEseguiti(QuantiEserciziEseguiti, 0) = "Liv. " & (My.Settings.LivelloScelto).ToString
+        ElencoEserciziEseguiti(QuantiEserciziEseguiti, 0) = "Liv. " & My.Settings.LivelloScelto.ToString
         ElencoEserciziEseguiti(QuantiEserciziEseguiti, 1) = LabelParolaDaLeggere.Text
         ElencoEserciziEseguiti(QuantiEserciziEseguiti, 2) = ""
         ElencoEserciziEseguiti(QuantiEserciziEseguiti, 3) = ""
@@ -235,7 +235,7 @@ Friend Class FormSoloLettura
         My.Settings.LivelloScelto = My.Settings.LivelloScelto + 1
         ' Reloading after the level changes also refreshes the list name in the status bar.
         LeggiLista()
-        MsgBox("Il livello ora è impostato a  " & (My.Settings.LivelloScelto).ToString)
+        MsgBox("Il livello ora è impostato a  " & My.Settings.LivelloScelto.ToString)
         MostraPulsanteperProseguire()
 
     End Sub
@@ -260,7 +260,7 @@ Friend Class FormSoloLettura
         QuanteErrate = 0
         My.Settings.LivelloScelto = My.Settings.LivelloScelto - 1
         LeggiLista()
-        MsgBox("Il livello ora è impostato a  " & (My.Settings.LivelloScelto).ToString)
+        MsgBox("Il livello ora è impostato a  " & My.Settings.LivelloScelto.ToString)
         MostraPulsanteperProseguire()
     End Sub
 
@@ -296,7 +296,7 @@ Friend Class FormSoloLettura
             ScriviTesto("", 0)
             ' Four columns (level, word, repetitions, errors) and one header row plus one row per
             ' word shown.
-            InserisciTabella(4, (QuantiEserciziEseguiti + 1))
+            InserisciTabella(4, QuantiEserciziEseguiti + 1)
             InserisciTestoCentratoCella(3, 1, "Ripetizioni", 12)
             InserisciTestoCentratoCella(4, 1, "Errori", 12)
 
@@ -334,8 +334,8 @@ Friend Class FormSoloLettura
         ImpostaStatusBar()
         VecchiaParolaErrata = ""
         ' Results go into the row of the word currently shown; marking it again overwrites them.
-        ElencoEserciziEseguiti(QuantiEserciziEseguiti, 2) = (RipetizioniNellaParola).ToString
-        ElencoEserciziEseguiti(QuantiEserciziEseguiti, 3) = (ErroriNellaParola).ToString
+        ElencoEserciziEseguiti(QuantiEserciziEseguiti, 2) = RipetizioniNellaParola.ToString
+        ElencoEserciziEseguiti(QuantiEserciziEseguiti, 3) = ErroriNellaParola.ToString
         ' gestione del livello, se su cambiamento automatico
         If My.Settings.CambioLivello Then
             QuanteEsatte = QuanteEsatte + 1

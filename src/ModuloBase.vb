@@ -61,7 +61,7 @@ Module ModuloBase
         ' Destination must not be empty, since the last character is read. The separator is added
         ' so entry names can be appended directly.
         If NomeCartellaDestinazione(NomeCartellaDestinazione.Length - 1) <> Path.DirectorySeparatorChar Then
-            NomeCartellaDestinazione &= CStr(Path.DirectorySeparatorChar)
+            NomeCartellaDestinazione &= Path.DirectorySeparatorChar
         End If
         If Not Directory.Exists(NomeCartellaDestinazione) Then
             Directory.CreateDirectory(NomeCartellaDestinazione)

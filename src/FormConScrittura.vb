@@ -41,7 +41,7 @@ Friend Class FormConScrittura
     Private TempoImpostato As Double = My.Settings.VelocitaPresentazioneParola / 10
 
 
-    Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub FormConScrittura_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         ImpostaForm(Me)
         TextParolaDaScrivere.Text = ""
 
@@ -134,12 +134,12 @@ Friend Class FormConScrittura
         Me.lblErrati.Text = "Non corretti: " & NonCorretti.ToString & SpazioLabel
     End Sub
 
-    Private Sub Form1_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub FormConScrittura_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' Focus on the start button lets Enter start the first word.
         Me.CommandMostraParola.Focus()
     End Sub
     Private Sub mnuaumenta_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuaumenta.Click
-        ' Stored in My.Settings so Form1_Load applies the new size next time.
+        ' Stored in My.Settings so FormConScrittura_Load applies the new size next time.
         My.Settings.QualeCarattereTesto = New Font(My.Settings.QualeCarattereTesto.Name, My.Settings.QualeCarattereTesto.Size + 2, My.Settings.QualeCarattereTesto.Style)
 
         Me.LabelParolaDaLeggere.Font = My.Settings.QualeCarattereTesto

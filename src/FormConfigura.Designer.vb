@@ -60,7 +60,7 @@ Partial Class FormConfigura
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents CheckDisabilitaMousePersonalizzato As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckUsaPuntatoreGrande As System.Windows.Forms.CheckBox
     'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
     'Può essere modificata in Progettazione Windows Form.  
     'Non modificarla nell'editor del codice.
@@ -114,7 +114,7 @@ Partial Class FormConfigura
         Me.TabPage2 = New System.Windows.Forms.TabPage()
         Me.WinFormResizer1 = New FengariSystem.Windows.Forms.WinFormResizer(Me.components)
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.CheckDisabilitaMousePersonalizzato = New System.Windows.Forms.CheckBox()
+        Me.CheckUsaPuntatoreGrande = New System.Windows.Forms.CheckBox()
         Me.MainMenu1.SuspendLayout()
         Me.FramePerSfondo.SuspendLayout()
         Me.TabControl1.SuspendLayout()
@@ -716,7 +716,7 @@ Partial Class FormConfigura
         '
         'TabPage2
         '
-        Me.TabPage2.Controls.Add(Me.CheckDisabilitaMousePersonalizzato)
+        Me.TabPage2.Controls.Add(Me.CheckUsaPuntatoreGrande)
         Me.TabPage2.Controls.Add(Me.Label4)
         Me.TabPage2.Location = New System.Drawing.Point(4, 29)
         Me.TabPage2.Name = "TabPage2"
@@ -746,15 +746,15 @@ Partial Class FormConfigura
         Me.Label4.Text = "Il software è interamente utilizzabile da tastiera," & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "quindi utili" & _
     "zabile con tastiere esterne, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "anche a scansione"
         '
-        'CheckDisabilitaMousePersonalizzato
+        'CheckUsaPuntatoreGrande
         '
-        Me.CheckDisabilitaMousePersonalizzato.AutoSize = True
-        Me.CheckDisabilitaMousePersonalizzato.Location = New System.Drawing.Point(69, 76)
-        Me.CheckDisabilitaMousePersonalizzato.Name = "CheckDisabilitaMousePersonalizzato"
-        Me.CheckDisabilitaMousePersonalizzato.Size = New System.Drawing.Size(494, 24)
-        Me.CheckDisabilitaMousePersonalizzato.TabIndex = 1
-        Me.CheckDisabilitaMousePersonalizzato.Text = "Permetti al software di utilizzare un puntatore grande"
-        Me.CheckDisabilitaMousePersonalizzato.UseVisualStyleBackColor = True
+        Me.CheckUsaPuntatoreGrande.AutoSize = True
+        Me.CheckUsaPuntatoreGrande.Location = New System.Drawing.Point(69, 76)
+        Me.CheckUsaPuntatoreGrande.Name = "CheckUsaPuntatoreGrande"
+        Me.CheckUsaPuntatoreGrande.Size = New System.Drawing.Size(494, 24)
+        Me.CheckUsaPuntatoreGrande.TabIndex = 1
+        Me.CheckUsaPuntatoreGrande.Text = "Permetti al software di utilizzare un puntatore grande"
+        Me.CheckUsaPuntatoreGrande.UseVisualStyleBackColor = True
         '
         'FormConfigura
         '

@@ -94,7 +94,7 @@ Partial Friend Class FormConfigura
     '********************
     '* puntatore grande
     '********************
-    CheckDisabilitaMousePersonalizzato.Checked = My.Settings.UsaPuntatoreGrande
+    CheckUsaPuntatoreGrande.Checked = My.Settings.UsaPuntatoreGrande
 
     '********************
     '* liste di parole
@@ -345,8 +345,8 @@ Partial Friend Class FormConfigura
 
 
   '***puntatore grande
-  Private Sub CheckDisabilitaMousePersonalizzato_CheckedChanged(sender As Object, e As EventArgs) Handles CheckDisabilitaMousePersonalizzato.CheckedChanged
-    My.Settings.UsaPuntatoreGrande = CheckDisabilitaMousePersonalizzato.Checked
+  Private Sub CheckUsaPuntatoreGrande_CheckedChanged(sender As Object, e As EventArgs) Handles CheckUsaPuntatoreGrande.CheckedChanged
+    My.Settings.UsaPuntatoreGrande = CheckUsaPuntatoreGrande.Checked
   End Sub
 
   Public Sub mnuEsci_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuEsci.Click
@@ -361,15 +361,15 @@ Partial Friend Class FormConfigura
   '********************
 
   Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
-    Dim OFD As New SaveFileDialog
+    Dim FinestraSalvaLista As New SaveFileDialog
 
-    OFD.InitialDirectory = CartellaListe
-    OFD.Filter = "*.txt|*.txt"
+    FinestraSalvaLista.InitialDirectory = CartellaListe
+    FinestraSalvaLista.Filter = "*.txt|*.txt"
 
-    If OFD.ShowDialog() <> DialogResult.OK Then Exit Sub
+    If FinestraSalvaLista.ShowDialog() <> DialogResult.OK Then Exit Sub
     Dim Scrittore As StreamWriter
     ' This StreamWriter overwrites an existing file of the same name.
-    Scrittore = New StreamWriter(OFD.FileName)
+    Scrittore = New StreamWriter(FinestraSalvaLista.FileName)
     Scrittore.Write(Text1.Text)
     Scrittore.Close()
 

@@ -27,7 +27,7 @@ Friend Class FormSoloLettura
     ''' created and is also used for the status bar and the export.
     ''' </summary>
     Private TempoImpostato As Double = My.Settings.VelocitaPresentazioneParola / 10
-    Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub FormSoloLettura_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
 
         ImpostaForm(Me)
@@ -102,7 +102,7 @@ Friend Class FormSoloLettura
         lblErrati.Text = "Non corretti: " & NonCorretti.ToString & SpazioLabel
     End Sub
 
-    Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub FormSoloLettura_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         ' Focus is set here because controls cannot take focus before the form is shown.
         CommandMostraParola.Focus()
     End Sub

@@ -39,9 +39,9 @@ Module ModuloBase
     Public Sub SuonoSi()
         Try
             If My.Settings.SuoniRinforzo = False Then Exit Sub
-            Dim FileMp3 As New clsSuoni
-            FileMp3.FileName = My.Application.Info.DirectoryPath & "\suoni\si.wav"
-            FileMp3.PlaySync()
+            Dim Suono As New clsSuoni
+            Suono.FileName = My.Application.Info.DirectoryPath & "\suoni\si.wav"
+            Suono.PlaySync()
         Catch ex As Exception
 
         End Try
@@ -49,9 +49,9 @@ Module ModuloBase
     Public Sub SuonoNo()
         Try
             If My.Settings.SuoniRinforzo = False Then Exit Sub
-            Dim FileMp3 As New clsSuoni
-            FileMp3.FileName = My.Application.Info.DirectoryPath & "\suoni\no.wav"
-            FileMp3.PlaySync()
+            Dim Suono As New clsSuoni
+            Suono.FileName = My.Application.Info.DirectoryPath & "\suoni\no.wav"
+            Suono.PlaySync()
         Catch ex As Exception
 
         End Try

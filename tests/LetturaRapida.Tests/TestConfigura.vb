@@ -120,7 +120,7 @@ Public Class TestConfigura
             Dim Configura As FormConfigura = ApriConfigurazione()
             Esegui(Sub()
                        Configura.TabControl1.SelectedTab = Configura.TabPage2
-                       Configura.CheckDisabilitaMousePersonalizzato.Checked = Grande
+                       Configura.CheckUsaPuntatoreGrande.Checked = Grande
                        Configura.mnuEsci.PerformClick()
                        Programma.Forms.FormMenu._Command1_0.PerformClick()
                        Dim Esercizio As FormConScrittura = Programma.Forms.FormConScrittura
